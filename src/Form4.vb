@@ -1,0 +1,100 @@
+''' <summary>
+''' Borderless playlist window. Panel1 serves as the drag handle, and the playlist state lives under
+''' the user's registry key.
+''' </summary>
+Public Class Form4
+
+
+    Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Panel1_Paint(sender As Object, e As PaintEventArgs) Handles Panel1.Paint
+
+    End Sub
+    Dim mouse_move As Point
+    Private Sub Panel1_MouseDown(sender As Object, e As MouseEventArgs) Handles Panel1.MouseDown
+        ' Stores the negated offset of the cursor from the form origin. Example: a click at (10,
+        ' 5) in Panel1 at (262, 18) gives (-272, -23), so a cursor at screen (500, 300) puts the
+        ' form at (228, 277). This works because the form has no border.
+        mouse_move = New Point(-e.X - Panel1.Left, -e.Y - Panel1.Top)
+    End Sub
+
+    Private Sub Panel1_MouseMove(sender As Object, e As MouseEventArgs) Handles Panel1.MouseMove
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            Dim mouse_position As Point = MousePosition
+            mouse_position.Offset(mouse_move.X, mouse_move.Y)
+            Me.Location = mouse_position
+        End If
+    End Sub
+
+    Private Sub Form4_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Dim b As Object
+        Dim c As Object
+        b = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\WelmeZo Music Player\Playlist", "DirSet", Nothing)
+        c = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\WelmeZo Music Player\Playlist", "SongsLeft", Nothing)
+        ' A missing DirSet reads as Nothing, which compares equal to 0, so the first run seeds the
+        ' registry.
+        If b = 0 Then
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist", "DirSet", 1)
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist", "SongsLeft", 20)
+            Label2.Text = "You have 20/20 songs on your playlist."
+            createlist()
+        Else
+            loadlist()
+        End If
+        Dim i As Integer = c
+        Label2.Text = "You have " & i & "/20 songs on your playlist."
+    End Sub
+    Private Sub loadlist()
+
+    End Sub
+
+    ''' <summary>
+    ''' Writes slots "1" to "20", each holding ".", to match the 20 in SongsLeft and in the label
+    ''' text.
+    ''' </summary>
+    Private Sub createlist()
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "1", ".")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "2", ".")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "3", ".")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "4", ".")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "5", ".")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "6", ".")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "7", ".")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "8", ".")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "9", ".")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "10", ".")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "11", ".")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "12", ".")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "13", ".")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "14", ".")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "15", ".")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "16", ".")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "17", ".")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "18", ".")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "19", ".")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs", "20", ".")
+    End Sub
+
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
+        Dim b As Object
+        b = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\WelmeZo Music Player\Playlist", "SongsLeft", Nothing)
+        ' SongsLeft counts free slots. A missing value also reads as 0 and is treated as full.
+        If b = 0 Then
+            MsgBox("Your playlist is full.", MsgBoxStyle.Critical, "Full")
+        Else
+            ' A slot is used only when the dialog returns OK. Cancelling leaves the count
+            ' unchanged.
+            If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+                Dim intb As Integer = b
+                ' Since 0 is rejected above, a count starting at 20 stops at 0.
+                intb -= 1
+                Dim k As Integer = intb
+                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist", "SongsLeft", k)
+
+            End If
+        End If
+
+    End Sub
+End Class
