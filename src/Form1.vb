@@ -334,21 +334,28 @@ Public Class Form1
         If opened = 0 OrElse ListBox1.SelectedItem Is Nothing Then
             MsgBox("No file was selected", MsgBoxStyle.Critical, "No File")
         Else
-            wmp.URL = ListBox1.SelectedItem.ToString()
-            Dim titleinfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Title")
-            Dim artistinfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Artist")
-            Dim albuminfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Album")
+            playsong(ListBox1.SelectedItem.ToString())
+        End If
+    End Sub
 
-            PictureBox1.Image = My.Resources.unset
-            Label1.Text = titleinfo
-            Label2.Text = artistinfo
-            Label6.Text = albuminfo
-            If Label2.Text = "" Then
-                Label2.Text = "Unknown Artist"
-            End If
-            If Label6.Text = "" Then
-                Label6.Text = "Unknown Album"
-            End If
+    ''' <summary>
+    ''' Plays a song and shows its title, artist and album. Form4's Play uses it too.
+    ''' </summary>
+    Friend Sub playsong(song As String)
+        wmp.URL = song
+        Dim titleinfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Title")
+        Dim artistinfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Artist")
+        Dim albuminfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Album")
+
+        PictureBox1.Image = My.Resources.unset
+        Label1.Text = titleinfo
+        Label2.Text = artistinfo
+        Label6.Text = albuminfo
+        If Label2.Text = "" Then
+            Label2.Text = "Unknown Artist"
+        End If
+        If Label6.Text = "" Then
+            Label6.Text = "Unknown Album"
         End If
     End Sub
 
@@ -361,6 +368,13 @@ Public Class Form1
             MsgBox("No file was selected", MsgBoxStyle.Critical, "No File")
         End If
 
+    End Sub
+
+    'Open From Playlist button
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        ListBox1.Items.AddRange(Form4.songs())
+        Panel2.Hide()
+        opened = 1
     End Sub
 
     'Remove

@@ -3,7 +3,7 @@
 ''' the user's registry key.
 ''' </summary>
 Public Class Form4
-
+    Const songsKey As String = "HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist\Songs"
 
     Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click
         Me.Close()
@@ -32,7 +32,6 @@ Public Class Form4
         Dim b As Object
         Dim c As Object
         b = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\WelmeZo Music Player\Playlist", "DirSet", Nothing)
-        c = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\WelmeZo Music Player\Playlist", "SongsLeft", Nothing)
         ' A missing DirSet reads as Nothing, which compares equal to 0, so the first run seeds the
         ' registry.
         If b = 0 Then
@@ -43,12 +42,27 @@ Public Class Form4
         Else
             loadlist()
         End If
+        c = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\WelmeZo Music Player\Playlist", "SongsLeft", Nothing)
         Dim i As Integer = c
         Label2.Text = "You have " & i & "/20 songs on your playlist."
     End Sub
     Private Sub loadlist()
-
+        ListBox1.Items.AddRange(songs())
     End Sub
+
+    ''' <summary>
+    ''' The values of slots "1" to "20" in order; a free slot, or one not yet written, holds ".".
+    ''' </summary>
+    Private Shared Function slots() As String()
+        Return Enumerable.Range(1, 20).Select(Function(n) CStr(If(My.Computer.Registry.GetValue(songsKey, n.ToString(), Nothing), "."))).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' The songs on the playlist, free slots left out. Form1's "Open From Playlist" reads them too.
+    ''' </summary>
+    Friend Shared Function songs() As String()
+        Return slots().Where(Function(song) song <> ".").ToArray()
+    End Function
 
     ''' <summary>
     ''' Writes slots "1" to "20", each holding ".", to match the 20 in SongsLeft and in the label
@@ -92,9 +106,32 @@ Public Class Form4
                 intb -= 1
                 Dim k As Integer = intb
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist", "SongsLeft", k)
-
+                ' The song goes into the first free slot.
+                My.Computer.Registry.SetValue(songsKey, (Array.IndexOf(slots(), ".") + 1).ToString(), OpenFileDialog1.FileName)
+                ListBox1.Items.Add(OpenFileDialog1.FileName)
+                Label2.Text = "You have " & k & "/20 songs on your playlist."
             End If
         End If
 
+    End Sub
+
+    Private Sub PlayToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PlayToolStripMenuItem.Click
+        If ListBox1.SelectedItem Is Nothing Then
+            MsgBox("No file was selected", MsgBoxStyle.Critical, "No File")
+        Else
+            Form1.playsong(ListBox1.SelectedItem.ToString())
+        End If
+    End Sub
+
+    Private Sub RemoveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RemoveToolStripMenuItem.Click
+        If ListBox1.SelectedItem IsNot Nothing Then
+            ' Frees the first slot holding the selected song and gives SongsLeft one back.
+            Dim song As String = ListBox1.SelectedItem.ToString()
+            My.Computer.Registry.SetValue(songsKey, (Array.IndexOf(slots(), song) + 1).ToString(), ".")
+            Dim k As Integer = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\WelmeZo Music Player\Playlist", "SongsLeft", Nothing) + 1
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist", "SongsLeft", k)
+            ListBox1.Items.Remove(song)
+            Label2.Text = "You have " & k & "/20 songs on your playlist."
+        End If
     End Sub
 End Class
