@@ -57,42 +57,41 @@ Public Class Form1
 
     'Volume TrackBar ...................................................................................................
     Private Sub TrackBar1_Scroll(sender As Object, e As EventArgs) Handles TrackBar1.Scroll
-        ' TrackBar1 keeps its default range of 0 to 10. Each position adds ten times its value to
-        ' the current volume rather than setting it, and 0 subtracts 100. At volume 40, moving to
-        ' 3 gives 70.
+        ' TrackBar1 keeps its default range of 0 to 10, and each position sets the volume to ten
+        ' times its value. Moving to 3 gives 30 whatever the volume was.
         vol = (TrackBar1.Value)
         If vol = 10 Then
-            wmp.settings.volume = wmp.settings.volume + 100
+            wmp.settings.volume = 100
         End If
         If vol = 9 Then
-            wmp.settings.volume = wmp.settings.volume + 90
+            wmp.settings.volume = 90
         End If
         If vol = 8 Then
-            wmp.settings.volume = wmp.settings.volume + 80
+            wmp.settings.volume = 80
         End If
         If vol = 7 Then
-            wmp.settings.volume = wmp.settings.volume + 70
+            wmp.settings.volume = 70
         End If
         If vol = 6 Then
-            wmp.settings.volume = wmp.settings.volume + 60
+            wmp.settings.volume = 60
         End If
         If vol = 5 Then
-            wmp.settings.volume = wmp.settings.volume + 50
+            wmp.settings.volume = 50
         End If
         If vol = 4 Then
-            wmp.settings.volume = wmp.settings.volume + 40
+            wmp.settings.volume = 40
         End If
         If vol = 3 Then
-            wmp.settings.volume = wmp.settings.volume + 30
+            wmp.settings.volume = 30
         End If
         If vol = 2 Then
-            wmp.settings.volume = wmp.settings.volume + 20
+            wmp.settings.volume = 20
         End If
         If vol = 1 Then
-            wmp.settings.volume = wmp.settings.volume + 10
+            wmp.settings.volume = 10
         End If
         If vol = 0 Then
-            wmp.settings.volume = wmp.settings.volume - 100
+            wmp.settings.volume = 0
         End If
     End Sub
 

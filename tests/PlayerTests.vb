@@ -60,9 +60,8 @@ Public Class PlayerTests
     End Sub
 
     <Fact>
-    Public Sub Volume_slider_adds_to_the_volume_and_Mute_silences()
+    Public Sub Volume_slider_sets_the_volume_and_Mute_silences()
         Dim form = Main()
-        Click(form.Label11)
         form.TrackBar1.Value = 3
         GetType(TrackBar).GetMethod("OnScroll", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.TrackBar1, {EventArgs.Empty})
         Assert.Equal(30, form.wmp.settings.volume)
