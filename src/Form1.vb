@@ -114,6 +114,7 @@ Public Class Form1
         For Each arguments In My.Application.CommandLineArgs
             Dim Text1 = arguments
             wmp.URL = Text1
+            fl = wmp.URL
             Dim titleinfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Title")
             Dim artistinfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Artist")
             Dim albuminfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Album")
@@ -185,8 +186,8 @@ Public Class Form1
                 PictureBox1.Image = My.Resources.unset
 
             End If
-            ' fl records the last file opened here, and the Play button reads it to tell whether
-            ' anything has been played.
+            ' fl records the last file loaded, here, from the command line or through playsong, and
+            ' the Play button reads it to tell whether anything has been played.
             fl = wmp.URL
 
             TextBox1.Text = titleinfo
@@ -342,6 +343,7 @@ Public Class Form1
     ''' </summary>
     Friend Sub playsong(song As String)
         wmp.URL = song
+        fl = wmp.URL
         Dim titleinfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Title")
         Dim artistinfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Artist")
         Dim albuminfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Album")

@@ -81,6 +81,8 @@ Public Class PlayerTests
         form.ListBox1.SelectedIndex = 0
         form.PlayToolStripMenuItem.PerformClick()
         Assert.Equal("Morning Light", form.Label1.Text)
+        Click(form.PictureBox8)
+        Assert.Null(Answer(Sub() Click(form.PictureBox5)))
 
         form.RemoveFromListToolStripMenuItem.PerformClick()
         Assert.Empty(form.ListBox1.Items)

@@ -13,10 +13,17 @@ Public MustInherit Class Ui
         Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(PlayerKey, False)
     End Sub
 
-    ''' <summary>The main window, shown; Load has run with the test host's arguments.</summary>
+    ''' <summary>
+    ''' The main window, shown. Its Load opens the test host's own arguments as songs, so on the
+    ''' first showing the last-file marker is cleared, as a start without songs leaves it.
+    ''' </summary>
     Friend Function Main() As Global.BelvoZa.Form1
-        Global.BelvoZa.My.MyProject.Forms.Form1.Show()
-        Return Global.BelvoZa.My.MyProject.Forms.Form1
+        Dim form = Global.BelvoZa.My.MyProject.Forms.Form1
+        If Not form.Visible Then
+            form.Show()
+            GetType(Global.BelvoZa.Form1).GetField("fl", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(form, "")
+        End If
+        Return form
     End Function
 
     Friend Shared Sub Click(control As Control)
