@@ -363,8 +363,8 @@ Public Class Form1
     'Open Original
     Private Sub OpenOriginalFileLocationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenOriginalFileLocationToolStripMenuItem.Click
         If opened = 1 AndAlso ListBox1.SelectedItem IsNot Nothing Then
-            ' Process.Start with a file path opens the file in its associated program.
-            System.Diagnostics.Process.Start(ListBox1.SelectedItem.ToString())
+            ' Process.Start with a folder path shows that folder, the one that holds the file.
+            System.Diagnostics.Process.Start(IO.Path.GetDirectoryName(ListBox1.SelectedItem.ToString()))
         Else
             MsgBox("No file was selected", MsgBoxStyle.Critical, "No File")
         End If
