@@ -11,8 +11,6 @@ Public Class Form1
     'Label Close Click ...................................................................................................
     Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click
         End
-        End
-        End
     End Sub
 
     'Label Minimize Click ...................................................................................................
@@ -27,7 +25,6 @@ Public Class Form1
 
     'Label Top Panel Mouse Down ...................................................................................................
     Private Sub Panel1_MouseDown(sender As Object, ByVal e As MouseEventArgs) Handles Panel1.MouseDown
-        mouse_move = New Point
         ' Stores the grab point relative to the form, negated, so MouseMove can place the form
         ' from the cursor alone. With no border, the form's corner and its client origin coincide.
         ' Example: a click at X 10 in the panel at Left 383 gives -393, so the cursor at screen X
@@ -59,7 +56,7 @@ Public Class Form1
     Private Sub TrackBar1_Scroll(sender As Object, e As EventArgs) Handles TrackBar1.Scroll
         ' TrackBar1 keeps its default range of 0 to 10, and each position sets the volume to ten
         ' times its value. Moving to 3 gives 30 whatever the volume was.
-        vol = (TrackBar1.Value)
+        vol = TrackBar1.Value
         If vol = 10 Then
             wmp.settings.volume = 100
         End If
@@ -107,13 +104,10 @@ Public Class Form1
         ' MaxLength only limits typing, so it does not cap the titles assigned in code below.
         TextBox1.MaxLength = 16
 
-        Dim arguments As String = ""
-
         ' Each argument is loaded in turn, so with several files the last one is left loaded and
         ' shown.
-        For Each arguments In My.Application.CommandLineArgs
-            Dim Text1 = arguments
-            wmp.URL = Text1
+        For Each argument As String In My.Application.CommandLineArgs
+            wmp.URL = argument
             fl = wmp.URL
             Dim titleinfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Title")
             Dim artistinfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Artist")
@@ -138,7 +132,6 @@ Public Class Form1
             If Label1.Text.Length > 18 Then
 
                 Dim N As Integer = 17
-                Dim i As Integer = TextBox1.Text.Length - N
                 Dim chars As Char() = TextBox1.Text.ToCharArray.Take(N).ToArray()
                 TextBox1.Text = New String(chars)
                 Label1.Text = TextBox1.Text & "..."
@@ -155,7 +148,7 @@ Public Class Form1
 
             End If
             ' rtf holds the path only so see() can search it for the drive letter.
-            rtf.Text = Text1
+            rtf.Text = argument
             see()
         Next
 
@@ -195,7 +188,6 @@ Public Class Form1
             If Label1.Text.Length > 18 Then
 
                 Dim N As Integer = 17
-                Dim i As Integer = TextBox1.Text.Length - N
                 Dim chars As Char() = TextBox1.Text.ToCharArray.Take(N).ToArray()
                 TextBox1.Text = New String(chars)
                 Label1.Text = TextBox1.Text & "..."
