@@ -2,9 +2,9 @@ Public Class Form1
     'Fields
     Private mouse_move As Point
     Dim vol As Integer = 0
-    Dim sdif As Integer = 0
+    Dim showDifferent As Integer = 0
     Dim auto As Integer = 0
-    Dim fl As String = ""
+    Dim lastFile As String = ""
     Dim opened As Integer = 0
     Dim isRepeating As Integer = 0
 
@@ -97,7 +97,7 @@ Public Class Form1
         ' A missing key or value gives Nothing, which CInt turns into 0, so absent settings read
         ' as off. A non-numeric value makes CInt throw.
         Dim registryCheckShow = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\WelmeZo Music Player", "ShowDifferent", Nothing)
-        sdif = CInt(registryCheckShow)
+        showDifferent = CInt(registryCheckShow)
         Dim registryCheckStart = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\WelmeZo Music Player", "AutoStart", Nothing)
         auto = CInt(registryCheckStart)
 
@@ -108,7 +108,7 @@ Public Class Form1
         ' shown.
         For Each argument As String In My.Application.CommandLineArgs
             wmp.URL = argument
-            fl = wmp.URL
+            lastFile = wmp.URL
             Dim titleinfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Title")
             Dim artistinfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Artist")
             Dim albuminfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Album")
@@ -139,7 +139,7 @@ Public Class Form1
             End If
 
             ' auto = 1 keeps whatever picture is shown. Otherwise the placeholder is set, and
-            ' see() may still replace it.
+            ' showDrivePicture() may still replace it.
             If auto = 1 Then
 
             Else
@@ -147,9 +147,9 @@ Public Class Form1
                 PictureBox1.Image = My.Resources.unset
 
             End If
-            ' rtf holds the path only so see() can search it for the drive letter.
+            ' rtf holds the path only so showDrivePicture() can search it for the drive letter.
             rtf.Text = argument
-            see()
+            showDrivePicture()
         Next
 
     End Sub
@@ -179,9 +179,9 @@ Public Class Form1
                 PictureBox1.Image = My.Resources.unset
 
             End If
-            ' fl records the last file loaded, here, from the command line or through playsong, and
-            ' the Play button reads it to tell whether anything has been played.
-            fl = wmp.URL
+            ' lastFile records the last file loaded, here, from the command line or through
+            ' playsong, and the Play button reads it to tell whether anything has been played.
+            lastFile = wmp.URL
 
             TextBox1.Text = titleinfo
 
@@ -196,17 +196,17 @@ Public Class Form1
 
             rtf.Text = OpenFileDialog1.FileName
 
-            see()
+            showDrivePicture()
 
         Else
 
         End If
     End Sub
 
-    Private Sub see()
+    Private Sub showDrivePicture()
         ' Find returns the index of the first match or -1, so only a path that starts with D:, E:,
-        ' F: or G: counts. A match sets the drive picture over the one set before see() was
-        ' called.
+        ' F: or G: counts. A match sets the drive picture over the one set before
+        ' showDrivePicture() was called.
         If rtf.Find("D:") <> 0 Then
 
         Else
@@ -236,7 +236,7 @@ Public Class Form1
         wmp.Ctlcontrols.play()
 
         If Label1.Text = "No Song" Then
-            If fl = "" Then
+            If lastFile = "" Then
                 MsgBox("No files have been played.", MsgBoxStyle.Critical, "No File")
                 Exit Sub
             Else
@@ -246,7 +246,7 @@ Public Class Form1
         End If
 
         If Label1.Text = "Stopped" Then
-            If fl = "" Then
+            If lastFile = "" Then
                 MsgBox("No files have been played.", MsgBoxStyle.Critical, "No File")
             Else
                 Label2.Text = "--"
@@ -335,7 +335,7 @@ Public Class Form1
     ''' </summary>
     Friend Sub playsong(song As String)
         wmp.URL = song
-        fl = wmp.URL
+        lastFile = wmp.URL
         Dim titleinfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Title")
         Dim artistinfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Artist")
         Dim albuminfo As String = wmp.Ctlcontrols.currentItem.getItemInfo("Album")

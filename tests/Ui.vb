@@ -21,7 +21,7 @@ Public MustInherit Class Ui
         Dim form = Global.BelvoZa.My.MyProject.Forms.Form1
         If Not form.Visible Then
             form.Show()
-            GetType(Global.BelvoZa.Form1).GetField("fl", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(form, "")
+            GetType(Global.BelvoZa.Form1).GetField("lastFile", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(form, "")
         End If
         Return form
     End Function
