@@ -29,12 +29,10 @@ Public Class Form4
     End Sub
 
     Private Sub Form4_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Dim b As Object
-        Dim c As Object
-        b = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\WelmeZo Music Player\Playlist", "DirSet", Nothing)
+        Dim dirSet = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\WelmeZo Music Player\Playlist", "DirSet", Nothing)
         ' A missing DirSet reads as Nothing, which compares equal to 0, so the first run seeds the
         ' registry.
-        If b = 0 Then
+        If dirSet = 0 Then
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist", "DirSet", 1)
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist", "SongsLeft", 20)
             Label2.Text = "You have 20/20 songs on your playlist."
@@ -42,9 +40,8 @@ Public Class Form4
         Else
             loadlist()
         End If
-        c = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\WelmeZo Music Player\Playlist", "SongsLeft", Nothing)
-        Dim i As Integer = c
-        Label2.Text = "You have " & i & "/20 songs on your playlist."
+        Dim songsLeft As Integer = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\WelmeZo Music Player\Playlist", "SongsLeft", Nothing)
+        Label2.Text = "You have " & songsLeft & "/20 songs on your playlist."
     End Sub
     Private Sub loadlist()
         ListBox1.Items.AddRange(songs())
@@ -92,24 +89,22 @@ Public Class Form4
     End Sub
 
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
-        Dim b As Object
-        b = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\WelmeZo Music Player\Playlist", "SongsLeft", Nothing)
+        Dim songsLeft = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\WelmeZo Music Player\Playlist", "SongsLeft", Nothing)
         ' SongsLeft counts free slots. A missing value also reads as 0 and is treated as full.
-        If b = 0 Then
+        If songsLeft = 0 Then
             MsgBox("Your playlist is full.", MsgBoxStyle.Critical, "Full")
         Else
             ' A slot is used only when the dialog returns OK. Cancelling leaves the count
             ' unchanged.
             If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-                Dim intb As Integer = b
+                Dim count As Integer = songsLeft
                 ' Since 0 is rejected above, a count starting at 20 stops at 0.
-                intb -= 1
-                Dim k As Integer = intb
-                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist", "SongsLeft", k)
+                count -= 1
+                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist", "SongsLeft", count)
                 ' The song goes into the first free slot.
                 My.Computer.Registry.SetValue(songsKey, (Array.IndexOf(slots(), ".") + 1).ToString(), OpenFileDialog1.FileName)
                 ListBox1.Items.Add(OpenFileDialog1.FileName)
-                Label2.Text = "You have " & k & "/20 songs on your playlist."
+                Label2.Text = "You have " & count & "/20 songs on your playlist."
             End If
         End If
 
@@ -128,10 +123,10 @@ Public Class Form4
             ' Frees the first slot holding the selected song and gives SongsLeft one back.
             Dim song As String = ListBox1.SelectedItem.ToString()
             My.Computer.Registry.SetValue(songsKey, (Array.IndexOf(slots(), song) + 1).ToString(), ".")
-            Dim k As Integer = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\WelmeZo Music Player\Playlist", "SongsLeft", Nothing) + 1
-            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist", "SongsLeft", k)
+            Dim songsLeft As Integer = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\WelmeZo Music Player\Playlist", "SongsLeft", Nothing) + 1
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\WelmeZo Music Player\Playlist", "SongsLeft", songsLeft)
             ListBox1.Items.Remove(song)
-            Label2.Text = "You have " & k & "/20 songs on your playlist."
+            Label2.Text = "You have " & songsLeft & "/20 songs on your playlist."
         End If
     End Sub
 End Class
