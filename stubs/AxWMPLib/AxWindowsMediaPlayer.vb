@@ -112,7 +112,7 @@ End Class
 Public Class PlayerSettings
     Private level As Integer = 50
 
-    ' Kept within 0 to 100, since Form1 adds and subtracts past both ends.
+    ' Kept within 0 to 100, since Form1's Mute subtracts 100 from it.
     Public Property volume As Integer
         Get
             Return level
